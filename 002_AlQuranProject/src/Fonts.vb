@@ -1,0 +1,195 @@
+Public Class Fonts
+    ''' <summary>
+    ''' Application.Run blocks until this form closes and throws if the thread already runs a
+    ''' message loop.
+    ''' </summary>
+    Public Shared Sub Zaltemex()
+        Dim frmMain As Windows.Forms.Form
+        frmMain = New Fonts()
+        System.Windows.Forms.Application.Run(frmMain)
+    End Sub
+
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        onStart()
+    End Sub
+
+    Private Sub onStart()
+        Load_Fonts()
+        ' Apply stays disabled until a font is picked or the defaults are restored.
+        Button4.Enabled = False
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim fnt As FontDialog = New FontDialog()
+        Dim newline As String
+        fnt.ShowColor = True
+        ' The dialog is seeded with the label's current font and colour so it opens on the present
+        ' choice. Cancelling the dialog leaves the label untouched.
+        fnt.Font = Main.lblAVerse.Font
+        fnt.Color = Main.lblAVerse.ForeColor
+        newline = vbNewLine
+        If fnt.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Main.lblAVerse.Font = fnt.Font
+            Main.lblAVerse.ForeColor = fnt.Color
+            Button4.Enabled = True
+            TextBox1.Text = ""
+            TextBox1.AppendText("" & fnt.Font.Name)
+            TextBox1.AppendText(newline)
+            TextBox1.AppendText(" , Bold: " & fnt.Font.Bold)
+            TextBox1.AppendText(newline)
+            TextBox1.AppendText(" , Italic: " & fnt.Font.Italic)
+            TextBox1.AppendText(newline)
+            TextBox1.AppendText(" , Size: " & fnt.Font.Size)
+            TextBox1.AppendText(newline)
+            TextBox1.AppendText(" , Underline: " & fnt.Font.Underline)
+            TextBox1.AppendText(newline)
+        End If
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim fnt As FontDialog = New FontDialog()
+        fnt.ShowColor = True
+        fnt.Font = Main.lblVerse.Font
+        fnt.Color = Main.lblVerse.ForeColor
+        If fnt.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Main.lblVerse.Font = fnt.Font
+            Main.lblVerse.ForeColor = fnt.Color
+            Button4.Enabled = True
+            Dim newline As String
+            newline = vbNewLine
+            TextBox2.Text = ""
+            TextBox2.AppendText("" & fnt.Font.Name)
+            TextBox2.AppendText(newline)
+            TextBox2.AppendText(" , Bold: " & fnt.Font.Bold)
+            TextBox2.AppendText(newline)
+            TextBox2.AppendText(" , Italic: " & fnt.Font.Italic)
+            TextBox2.AppendText(newline)
+            TextBox2.AppendText(" , Size: " & fnt.Font.Size)
+            TextBox2.AppendText(newline)
+            TextBox2.AppendText(" , Underline: " & fnt.Font.Underline)
+            TextBox2.AppendText(newline)
+        End If
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim fnt As FontDialog = New FontDialog()
+        fnt.ShowColor = True
+        fnt.Font = Main.lblEVerse.Font
+        fnt.Color = Main.lblEVerse.ForeColor
+        If fnt.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Main.lblEVerse.Font = fnt.Font
+            Main.lblEVerse.ForeColor = fnt.Color
+            Button4.Enabled = True
+            Dim newline As String
+            newline = vbNewLine
+            TextBox3.Text = ""
+            TextBox3.AppendText("" & fnt.Font.Name)
+            TextBox3.AppendText(newline)
+            TextBox3.AppendText(" , Bold: " & fnt.Font.Bold)
+            TextBox3.AppendText(newline)
+            TextBox3.AppendText(" , Italic: " & fnt.Font.Italic)
+            TextBox3.AppendText(newline)
+            TextBox3.AppendText(" , Size: " & fnt.Font.Size)
+            TextBox3.AppendText(newline)
+            TextBox3.AppendText(" , Underline: " & fnt.Font.Underline)
+            TextBox3.AppendText(newline)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the fonts Main's labels hold now, not the saved settings: TextBox1 for lblAVerse,
+    ''' TextBox2 for lblVerse and TextBox3 for lblEVerse. For an 18 point regular font the parts
+    ''' read "Trebuchet MS", " , Bold: False" and so on, up to " , Size: 18".
+    ''' </summary>
+    Private Sub Load_Fonts()
+        Dim newline As String
+        newline = vbNewLine
+
+        TextBox1.Text = ""
+        TextBox1.AppendText("" & Main.lblAVerse.Font.Name)
+        TextBox1.AppendText(newline)
+        TextBox1.AppendText(" , Bold: " & Main.lblAVerse.Font.Bold)
+        TextBox1.AppendText(newline)
+        TextBox1.AppendText(" , Italic: " & Main.lblAVerse.Font.Italic)
+        TextBox1.AppendText(newline)
+        TextBox1.AppendText(" , Size: " & Main.lblAVerse.Font.Size)
+        TextBox1.AppendText(newline)
+        TextBox1.AppendText(" , Underline: " & Main.lblAVerse.Font.Underline)
+        TextBox1.AppendText(newline)
+
+        TextBox2.Text = ""
+        TextBox2.AppendText("" & Main.lblVerse.Font.Name)
+        TextBox2.AppendText(newline)
+        TextBox2.AppendText(" , Bold: " & Main.lblVerse.Font.Bold)
+        TextBox2.AppendText(newline)
+        TextBox2.AppendText(" , Italic: " & Main.lblVerse.Font.Italic)
+        TextBox2.AppendText(newline)
+        TextBox2.AppendText(" , Size: " & Main.lblVerse.Font.Size)
+        TextBox2.AppendText(newline)
+        TextBox2.AppendText(" , Underline: " & Main.lblVerse.Font.Underline)
+        TextBox2.AppendText(newline)
+
+        TextBox3.Text = ""
+        TextBox3.AppendText("" & Main.lblEVerse.Font.Name)
+        TextBox3.AppendText(newline)
+        TextBox3.AppendText(" , Bold: " & Main.lblEVerse.Font.Bold)
+        TextBox3.AppendText(newline)
+        TextBox3.AppendText(" , Italic: " & Main.lblEVerse.Font.Italic)
+        TextBox3.AppendText(newline)
+        TextBox3.AppendText(" , Size: " & Main.lblEVerse.Font.Size)
+        TextBox3.AppendText(newline)
+        TextBox3.AppendText(" , Underline: " & Main.lblEVerse.Font.Underline)
+        TextBox3.AppendText(newline)
+
+    End Sub
+
+    ''' <summary>
+    ''' Each choice was applied to Main's labels as soon as it was made, so Apply only has to close
+    ''' the dialog and keep them.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        ' The defaults take effect on Main at once, so Apply is enabled to keep them. Cancel
+        ' reverts them like any other change.
+        default_Fonts()
+        Button4.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Sizes are in points. If a family is not installed, the Font constructor substitutes a
+    ''' fallback family rather than throwing.
+    ''' </summary>
+    Private Sub default_Fonts()
+        Main.lblVerse.Font = New Font("Alvi Nastaleeq", 18)
+        Main.lblVerse.ForeColor = Color.Black
+        Main.lblAVerse.Font = New Font("Muhammadi Bold Font", 18)
+        Main.lblAVerse.ForeColor = Color.Black
+        Main.lblEVerse.Font = New Font("Trebuchet MS", 18)
+        Main.lblEVerse.ForeColor = Color.Black
+    End Sub
+
+    ''' <summary>
+    ''' Cancel undoes the live edits. The font buttons write straight to Main's labels, so the saved
+    ''' text, font and colour are copied back from My.Settings. Close does not end this handler, so
+    ''' the restore still runs after it.
+    ''' </summary>
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Me.Close()
+
+        Main.lblAVerse.Text = My.Settings.lblAVerse
+        Main.lblAVerse.Font = My.Settings.lblAVerse_font
+        Main.lblAVerse.ForeColor = My.Settings.lblAVerse_color
+
+        Main.lblEVerse.Text = My.Settings.lblEVerse
+        Main.lblEVerse.Font = My.Settings.lblEVerse_font
+        Main.lblEVerse.ForeColor = My.Settings.lblEVerse_color
+
+        Main.lblVerse.Text = My.Settings.lblVerse
+        Main.lblVerse.Font = My.Settings.lblVerse_font
+        Main.lblVerse.ForeColor = My.Settings.lblVerse_color
+
+    End Sub
+End Class

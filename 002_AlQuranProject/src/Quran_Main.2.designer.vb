@@ -1,0 +1,4 @@
+Partial Class Quran_Main
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class
