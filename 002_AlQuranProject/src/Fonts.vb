@@ -25,12 +25,12 @@ Public Class Fonts
         fnt.ShowColor = True
         ' The dialog is seeded with the label's current font and colour so it opens on the present
         ' choice. Cancelling the dialog leaves the label untouched.
-        fnt.Font = Main.lblAVerse.Font
-        fnt.Color = Main.lblAVerse.ForeColor
+        fnt.Font = Quran_Main.lblAVerse.Font
+        fnt.Color = Quran_Main.lblAVerse.ForeColor
         newline = vbNewLine
         If fnt.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Main.lblAVerse.Font = fnt.Font
-            Main.lblAVerse.ForeColor = fnt.Color
+            Quran_Main.lblAVerse.Font = fnt.Font
+            Quran_Main.lblAVerse.ForeColor = fnt.Color
             Button4.Enabled = True
             TextBox1.Text = ""
             TextBox1.AppendText("" & fnt.Font.Name)
@@ -49,11 +49,11 @@ Public Class Fonts
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim fnt As FontDialog = New FontDialog()
         fnt.ShowColor = True
-        fnt.Font = Main.lblVerse.Font
-        fnt.Color = Main.lblVerse.ForeColor
+        fnt.Font = Quran_Main.lblVerse.Font
+        fnt.Color = Quran_Main.lblVerse.ForeColor
         If fnt.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Main.lblVerse.Font = fnt.Font
-            Main.lblVerse.ForeColor = fnt.Color
+            Quran_Main.lblVerse.Font = fnt.Font
+            Quran_Main.lblVerse.ForeColor = fnt.Color
             Button4.Enabled = True
             Dim newline As String
             newline = vbNewLine
@@ -74,11 +74,11 @@ Public Class Fonts
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim fnt As FontDialog = New FontDialog()
         fnt.ShowColor = True
-        fnt.Font = Main.lblEVerse.Font
-        fnt.Color = Main.lblEVerse.ForeColor
+        fnt.Font = Quran_Main.lblEVerse.Font
+        fnt.Color = Quran_Main.lblEVerse.ForeColor
         If fnt.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Main.lblEVerse.Font = fnt.Font
-            Main.lblEVerse.ForeColor = fnt.Color
+            Quran_Main.lblEVerse.Font = fnt.Font
+            Quran_Main.lblEVerse.ForeColor = fnt.Color
             Button4.Enabled = True
             Dim newline As String
             newline = vbNewLine
@@ -106,39 +106,39 @@ Public Class Fonts
         newline = vbNewLine
 
         TextBox1.Text = ""
-        TextBox1.AppendText("" & Main.lblAVerse.Font.Name)
+        TextBox1.AppendText("" & Quran_Main.lblAVerse.Font.Name)
         TextBox1.AppendText(newline)
-        TextBox1.AppendText(" , Bold: " & Main.lblAVerse.Font.Bold)
+        TextBox1.AppendText(" , Bold: " & Quran_Main.lblAVerse.Font.Bold)
         TextBox1.AppendText(newline)
-        TextBox1.AppendText(" , Italic: " & Main.lblAVerse.Font.Italic)
+        TextBox1.AppendText(" , Italic: " & Quran_Main.lblAVerse.Font.Italic)
         TextBox1.AppendText(newline)
-        TextBox1.AppendText(" , Size: " & Main.lblAVerse.Font.Size)
+        TextBox1.AppendText(" , Size: " & Quran_Main.lblAVerse.Font.Size)
         TextBox1.AppendText(newline)
-        TextBox1.AppendText(" , Underline: " & Main.lblAVerse.Font.Underline)
+        TextBox1.AppendText(" , Underline: " & Quran_Main.lblAVerse.Font.Underline)
         TextBox1.AppendText(newline)
 
         TextBox2.Text = ""
-        TextBox2.AppendText("" & Main.lblVerse.Font.Name)
+        TextBox2.AppendText("" & Quran_Main.lblVerse.Font.Name)
         TextBox2.AppendText(newline)
-        TextBox2.AppendText(" , Bold: " & Main.lblVerse.Font.Bold)
+        TextBox2.AppendText(" , Bold: " & Quran_Main.lblVerse.Font.Bold)
         TextBox2.AppendText(newline)
-        TextBox2.AppendText(" , Italic: " & Main.lblVerse.Font.Italic)
+        TextBox2.AppendText(" , Italic: " & Quran_Main.lblVerse.Font.Italic)
         TextBox2.AppendText(newline)
-        TextBox2.AppendText(" , Size: " & Main.lblVerse.Font.Size)
+        TextBox2.AppendText(" , Size: " & Quran_Main.lblVerse.Font.Size)
         TextBox2.AppendText(newline)
-        TextBox2.AppendText(" , Underline: " & Main.lblVerse.Font.Underline)
+        TextBox2.AppendText(" , Underline: " & Quran_Main.lblVerse.Font.Underline)
         TextBox2.AppendText(newline)
 
         TextBox3.Text = ""
-        TextBox3.AppendText("" & Main.lblEVerse.Font.Name)
+        TextBox3.AppendText("" & Quran_Main.lblEVerse.Font.Name)
         TextBox3.AppendText(newline)
-        TextBox3.AppendText(" , Bold: " & Main.lblEVerse.Font.Bold)
+        TextBox3.AppendText(" , Bold: " & Quran_Main.lblEVerse.Font.Bold)
         TextBox3.AppendText(newline)
-        TextBox3.AppendText(" , Italic: " & Main.lblEVerse.Font.Italic)
+        TextBox3.AppendText(" , Italic: " & Quran_Main.lblEVerse.Font.Italic)
         TextBox3.AppendText(newline)
-        TextBox3.AppendText(" , Size: " & Main.lblEVerse.Font.Size)
+        TextBox3.AppendText(" , Size: " & Quran_Main.lblEVerse.Font.Size)
         TextBox3.AppendText(newline)
-        TextBox3.AppendText(" , Underline: " & Main.lblEVerse.Font.Underline)
+        TextBox3.AppendText(" , Underline: " & Quran_Main.lblEVerse.Font.Underline)
         TextBox3.AppendText(newline)
 
     End Sub
@@ -163,12 +163,12 @@ Public Class Fonts
     ''' fallback family rather than throwing.
     ''' </summary>
     Private Sub default_Fonts()
-        Main.lblVerse.Font = New Font("Alvi Nastaleeq", 18)
-        Main.lblVerse.ForeColor = Color.Black
-        Main.lblAVerse.Font = New Font("Muhammadi Bold Font", 18)
-        Main.lblAVerse.ForeColor = Color.Black
-        Main.lblEVerse.Font = New Font("Trebuchet MS", 18)
-        Main.lblEVerse.ForeColor = Color.Black
+        Quran_Main.lblVerse.Font = New Font("Alvi Nastaleeq", 18)
+        Quran_Main.lblVerse.ForeColor = Color.Black
+        Quran_Main.lblAVerse.Font = New Font("Muhammadi Bold Font", 18)
+        Quran_Main.lblAVerse.ForeColor = Color.Black
+        Quran_Main.lblEVerse.Font = New Font("Trebuchet MS", 18)
+        Quran_Main.lblEVerse.ForeColor = Color.Black
     End Sub
 
     ''' <summary>
@@ -179,17 +179,17 @@ Public Class Fonts
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Me.Close()
 
-        Main.lblAVerse.Text = My.Settings.lblAVerse
-        Main.lblAVerse.Font = My.Settings.lblAVerse_font
-        Main.lblAVerse.ForeColor = My.Settings.lblAVerse_color
+        Quran_Main.lblAVerse.Text = My.Settings.lblAVerse
+        Quran_Main.lblAVerse.Font = My.Settings.lblAVerse_font
+        Quran_Main.lblAVerse.ForeColor = My.Settings.lblAVerse_color
 
-        Main.lblEVerse.Text = My.Settings.lblEVerse
-        Main.lblEVerse.Font = My.Settings.lblEVerse_font
-        Main.lblEVerse.ForeColor = My.Settings.lblEVerse_color
+        Quran_Main.lblEVerse.Text = My.Settings.lblEVerse
+        Quran_Main.lblEVerse.Font = My.Settings.lblEVerse_font
+        Quran_Main.lblEVerse.ForeColor = My.Settings.lblEVerse_color
 
-        Main.lblVerse.Text = My.Settings.lblVerse
-        Main.lblVerse.Font = My.Settings.lblVerse_font
-        Main.lblVerse.ForeColor = My.Settings.lblVerse_color
+        Quran_Main.lblVerse.Text = My.Settings.lblVerse
+        Quran_Main.lblVerse.Font = My.Settings.lblVerse_font
+        Quran_Main.lblVerse.ForeColor = My.Settings.lblVerse_color
 
     End Sub
 End Class

@@ -192,7 +192,7 @@ Public Class New_Fonts
         ' Close does not end this handler, so the restore below still runs after the form closes.
         Me.Close()
         ' Reloads the text, font and colour of Main's three verse labels from My.Settings.
-        With Main
+        With Quran_Main
             .lblAVerse.Text = My.Settings.lblAVerse
             .lblAVerse.Font = My.Settings.lblAVerse_font
             .lblAVerse.ForeColor = My.Settings.lblAVerse_color

@@ -395,6 +395,32 @@ Partial Public Class Quran_Main
 
     End Sub
 
+    ''' <summary>
+    ''' cmbSurah follows the list, so the verse box and getAyat see the same chapter.
+    ''' </summary>
+    Private Sub lstSurah_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstSurah.SelectedIndexChanged
+        cmbSurah.SelectedIndex = lstSurah.SelectedIndex
+        getSurahInfo(2)
+    End Sub
+
+    ''' <summary>
+    ''' Entry i of bmrkList is row i of bmarklist, after a header entry at 0 as in fillSurahList.
+    ''' </summary>
+    Private Sub BarButtonItem25_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem25.ItemClick
+        getBookmarksList()
+        bmrkList.Items.Clear()
+        bmrkList.Items.Add("بک مارک")
+        For i As Integer = 1 To 114
+            If bmarklist(i, 0) = "" Then Exit For
+            bmrkList.Items.Add(bmarklist(i, 0))
+        Next
+        DockPanel6.Show()
+    End Sub
+
+    Private Sub bmrkList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmrkList.SelectedIndexChanged
+        If bmrkList.SelectedIndex > 0 Then getbmarkInfo()
+    End Sub
+
     Private Sub BarButtonItem7_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem7.ItemClick
         DockPanel3.Show()
     End Sub

@@ -15,8 +15,8 @@ Public Class Search
             If (dgQuran.RowCount > 0) Then
                 ' Column 0 is the hidden surahID and column 2 the verse number. The ID is used
                 ' unchanged as the combo index, so the combo's item order must match surah IDs.
-                Main.cmbSurah.SelectedIndex = CInt(dgQuran.Item(0, e.RowIndex).Value)
-                Main.txtVerseID.Text = CStr(dgQuran.Item(2, e.RowIndex).Value)
+                Quran_Main.cmbSurah.SelectedIndex = CInt(dgQuran.Item(0, e.RowIndex).Value)
+                Quran_Main.txtVerseID.Text = CStr(dgQuran.Item(2, e.RowIndex).Value)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

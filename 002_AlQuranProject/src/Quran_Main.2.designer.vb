@@ -1,4 +1,0 @@
-Partial Class Quran_Main
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class
