@@ -1,5 +1,3 @@
-Imports QuranCore.QuranCore
-
 ''' <summary>The jobs of the main window, Quran_Main, and the rules they rest on.</summary>
 Public Class MainWindowTests
 
@@ -16,7 +14,7 @@ Public Class MainWindowTests
         Prepare()
         Dim app As New Al_Quran_Project.My.MyApplication()
         Dim base = GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase)
-        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
         base.GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
         Dim form = CType(base.GetProperty("MainForm", flags).GetValue(app), Quran_Main)
         form.Show()

@@ -1,5 +1,3 @@
-Imports QuranCore.QuranCore
-
 ''' <summary>The font windows, Daily_Quran, Search and the QuranCore calls.</summary>
 Public Class OtherWindowsTests
 

@@ -1,6 +1,3 @@
-Imports System.Data.SQLite
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
