@@ -42,7 +42,9 @@ Partial Class Quran_Main
         Me.BarButtonItem13 = New DevExpress.XtraBars.BarButtonItem()
         Me.BarButtonItem14 = New DevExpress.XtraBars.BarButtonItem()
         Me.BarButtonItem15 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem16 = New DevExpress.XtraBars.BarButtonItem()
         Me.BarButtonItem17 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem18 = New DevExpress.XtraBars.BarButtonItem()
         Me.BarButtonItem21 = New DevExpress.XtraBars.BarButtonItem()
         Me.BarButtonItem22 = New DevExpress.XtraBars.BarButtonItem()
         Me.BarButtonItem23 = New DevExpress.XtraBars.BarButtonItem()
@@ -217,10 +219,20 @@ Partial Class Quran_Main
         Me.BarButtonItem15.Caption = "About"
         Me.BarButtonItem15.Name = "BarButtonItem15"
         '
+        'BarButtonItem16
+        '
+        Me.BarButtonItem16.Caption = "Search Window"
+        Me.BarButtonItem16.Name = "BarButtonItem16"
+        '
         'BarButtonItem17
         '
         Me.BarButtonItem17.Caption = "Exit"
         Me.BarButtonItem17.Name = "BarButtonItem17"
+        '
+        'BarButtonItem18
+        '
+        Me.BarButtonItem18.Caption = "Daily Quran"
+        Me.BarButtonItem18.Name = "BarButtonItem18"
         '
         'BarButtonItem21
         '
@@ -309,7 +321,7 @@ Partial Class Quran_Main
         '
         'RibbonPageGroup5
         '
-        Me.RibbonPageGroup5.ItemLinks.AddRange(New DevExpress.XtraBars.BarButtonItem() {Me.BarButtonItem17})
+        Me.RibbonPageGroup5.ItemLinks.AddRange(New DevExpress.XtraBars.BarButtonItem() {Me.BarButtonItem16, Me.BarButtonItem18, Me.BarButtonItem17})
         Me.RibbonPageGroup5.Name = "RibbonPageGroup5"
         Me.RibbonPageGroup5.Text = "Application"
         '
@@ -722,6 +734,7 @@ Partial Class Quran_Main
         Me.dgQuran.ReadOnly = True
         Me.dgQuran.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.dgQuran.RowHeadersVisible = False
+        Me.dgQuran.RowTemplate.Height = 30
         Me.dgQuran.Size = New System.Drawing.Size(998, 166)
         Me.dgQuran.TabIndex = 5
         '

@@ -375,7 +375,7 @@ Partial Public Class Quran_Main
     ''' Index 0 is the header entry, so it clears the verse box instead of loading a verse.
     ''' </summary>
     Private Sub cmbSurah_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSurah.SelectedIndexChanged
-
+        lstSurah.SelectedIndex = cmbSurah.SelectedIndex
 
         If cmbSurah.SelectedIndex = 0 Then
             txtVerseID.Text = ""
@@ -545,6 +545,14 @@ Partial Public Class Quran_Main
         txtSearch.Paste()
     End Sub
 
+    Private Sub BarButtonItem16_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem16.ItemClick
+        Search.Show()
+    End Sub
+
+    Private Sub BarButtonItem18_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem18.ItemClick
+        Daily_Quran.Show()
+    End Sub
+
     Private Sub BarButtonItem17_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem17.ItemClick
         Application.Exit()
     End Sub
@@ -631,8 +639,8 @@ Partial Public Class Quran_Main
 
     ''' <summary>
     ''' This handler is shared by the three verse boxes and the verse number box. Left and Right
-    ''' step one verse and cross into the neighbouring chapter at either end. Up and Down move both
-    ''' chapter lists.
+    ''' step one verse and cross into the neighbouring chapter at either end. Up and Down move the
+    ''' chapter in cmbSurah, which lstSurah follows.
     ''' </summary>
     Private Sub Quran_Main_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lblEVerse.KeyDown, lblVerse.KeyDown, txtVerseID.KeyDown, lblAVerse.KeyDown
         If e.KeyCode = Keys.Left Then
@@ -656,17 +664,13 @@ Partial Public Class Quran_Main
             End If
 
         ElseIf e.KeyCode = Keys.Up Then
-            ' Each list is moved independently. Up from chapter 1 reaches the header at index 0,
-            ' and Down does nothing while a list is on the header or its last entry.
+            ' cmbSurah alone is moved; lstSurah follows it. Up from chapter 1 reaches the header at
+            ' index 0, and Down does nothing while cmbSurah is on the header or its last entry.
             If cmbSurah.SelectedIndex = 0 Then Exit Sub
             cmbSurah.SelectedIndex -= 1
-            If lstSurah.SelectedIndex = 0 Then Exit Sub
-            lstSurah.SelectedIndex -= 1
         ElseIf e.KeyCode = Keys.Down Then
             If cmbSurah.SelectedIndex = 0 OrElse cmbSurah.SelectedIndex = cmbSurah.Items.Count - 1 Then Exit Sub
             cmbSurah.SelectedIndex += 1
-            If lstSurah.SelectedIndex = 0 OrElse lstSurah.SelectedIndex = lstSurah.Items.Count - 1 Then Exit Sub
-            lstSurah.SelectedIndex += 1
         End If
     End Sub
 

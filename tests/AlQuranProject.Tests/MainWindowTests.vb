@@ -120,6 +120,23 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub AChapterChosenInTheComboMovesTheList_SoPreviousUpAndNextCrossFromIt()
+        Dim form = MainAt(1, 1)
+        form.cmbSurah.SelectedIndex = 2
+        Assert.Equal(2, form.lstSurah.SelectedIndex)
+        Click(form.Previous)
+        AssertVerse(form, 1, 7)
+        form.cmbSurah.SelectedIndex = 114
+        Key(form.txtVerseID, Keys.Up)
+        AssertVerse(form, 113, 1)
+        form.cmbSurah.SelectedIndex = 112
+        form.txtVerseID.Text = "4"
+        Click(form.Next_)
+        AssertVerse(form, 113, 1)
+        Assert.Equal(113, form.lstSurah.SelectedIndex)
+    End Sub
+
+    <Fact>
     Public Sub Search_InEachLanguageFillsTheResults()
         Dim form = Main()
         form.DockPanel4.Hide()
@@ -130,6 +147,9 @@ Public Class MainWindowTests
         Assert.Equal("الله", form.testbox.Text)
         Assert.Equal(3, form.dgQuran.RowCount)
         Assert.Equal("3  results found!", form.lblsrch.Text)
+        ' Mono draws no cell text taller than its row.
+        Dim verse = TextRenderer.MeasureText(form.dgQuran.Item(3, 0).Value, form.dgQuran.Columns(3).DefaultCellStyle.Font)
+        Assert.True(form.dgQuran.Rows(0).Height >= verse.Height)
         form.RadioButton2.Checked = True
         form.txtSearch.Text = "رب"
         Key(form.txtSearch, Keys.Enter)

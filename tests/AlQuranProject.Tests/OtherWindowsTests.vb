@@ -49,10 +49,10 @@ Public Class OtherWindowsTests
     End Sub
 
     <Fact>
-    Public Sub DailyQuran_ShowsTheChosenChapterAndVerse()
-        Prepare()
-        Using daily As New Daily_Quran()
-            daily.Show()
+    Public Sub DailyQuran_FromItsButton_ShowsTheChosenChapterAndVerse()
+        Click(Main().BarButtonItem18)
+        Using daily = Al_Quran_Project.My.MyProject.Forms.Daily_Quran
+            Assert.True(daily.Visible)
             Assert.Equal(115, daily.cmbSurah.Items.Count)
             daily.cmbSurah.SelectedIndex = 112
             Assert.Equal("4", daily.lblAyat.Text)
@@ -65,10 +65,11 @@ Public Class OtherWindowsTests
     End Sub
 
     <Fact>
-    Public Sub SearchWindow_FindsInEachLanguage_AndOpensAResultInTheMainWindow()
+    Public Sub SearchWindow_FromItsButton_FindsInEachLanguage_AndOpensAResultInTheMainWindow()
         Dim form = MainAt(113, 1)
-        Using search As New Search()
-            search.Show()
+        Click(form.BarButtonItem16)
+        Using search = Al_Quran_Project.My.MyProject.Forms.Search
+            Assert.True(search.Visible)
             search.RadioButton1.Checked = True
             search.txtSearch.Text = "الله"
             Click(search.btnSearch)
