@@ -155,6 +155,7 @@ Public Class Fonts
         ' The defaults take effect on Main at once, so Apply is enabled to keep them. Cancel
         ' reverts them like any other change.
         default_Fonts()
+        Load_Fonts()
         Button4.Enabled = True
     End Sub
 

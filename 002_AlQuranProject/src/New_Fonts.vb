@@ -171,6 +171,7 @@ Public Class New_Fonts
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Call default_Fonts()
+        Call Load_Fonts()
         Button4.Enabled = True
     End Sub
     ''' <summary>

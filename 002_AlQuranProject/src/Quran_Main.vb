@@ -153,11 +153,11 @@ Partial Public Class Quran_Main
             lblVerse.Text = QuranCore.QuranCore.getAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
 
 
-            ' When TextBox1 holds a number, this second set replaces the first. When it is empty,
-            ' the conversion throws and the text loaded from txtVerseID stays.
-            lblAVerse.Text = getAAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(TextBox1.Text))
-            lblEVerse.Text = getEAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(TextBox1.Text))
-            lblVerse.Text = QuranCore.QuranCore.getAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(TextBox1.Text))
+            ' The second set reads the verse box too: TextBox1 counts only once Go or Enter has
+            ' copied it there, so a number typed in it and not yet sent never replaces the verse.
+            lblAVerse.Text = getAAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
+            lblEVerse.Text = getEAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
+            lblVerse.Text = QuranCore.QuranCore.getAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
 
         Catch ex As Exception
             Debug.WriteLine(ex.Message.ToString)
@@ -318,6 +318,7 @@ Partial Public Class Quran_Main
             If lstSurah.SelectedIndex = 114 Then Exit Sub
             lstSurah.SelectedIndex += 1
         Else
+            If Not Integer.TryParse(txtVerseID.Text, Nothing) Then Exit Sub
             txtVerseID.Text = Convert.ToInt32(txtVerseID.Text) + 1
             txtVerseID.Focus()
            
@@ -329,7 +330,8 @@ Partial Public Class Quran_Main
        
 
         ' Comparing the text to the number 1 converts the text, so an empty or non-numeric verse
-        ' box throws here.
+        ' box, which would throw there, leaves the verse as it is.
+        If Not Integer.TryParse(txtVerseID.Text, Nothing) Then Exit Sub
         If txtVerseID.Text = 1 Then
             If lstSurah.SelectedIndex = 1 Then Exit Sub
             lstSurah.SelectedIndex -= 1
@@ -510,7 +512,7 @@ Partial Public Class Quran_Main
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
 
-        Dim numbers As String = "0123456789$,"
+        Dim numbers As String = "0123456789" & ControlChars.Back
         If (numbers.IndexOf(e.KeyChar) = -1) Then
             e.Handled = True
         End If
@@ -644,7 +646,7 @@ Partial Public Class Quran_Main
     ''' </summary>
     Private Sub Quran_Main_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lblEVerse.KeyDown, lblVerse.KeyDown, txtVerseID.KeyDown, lblAVerse.KeyDown
         If e.KeyCode = Keys.Left Then
-            
+            If Not Integer.TryParse(txtVerseID.Text, Nothing) Then Exit Sub
             If txtVerseID.Text = 1 Then
                 If lstSurah.SelectedIndex = 1 Then Exit Sub
                 lstSurah.SelectedIndex -= 1
@@ -659,6 +661,7 @@ Partial Public Class Quran_Main
                 If lstSurah.SelectedIndex = 114 Then Exit Sub
                 lstSurah.SelectedIndex += 1
             Else
+                If Not Integer.TryParse(txtVerseID.Text, Nothing) Then Exit Sub
                 txtVerseID.Text = Convert.ToInt32(txtVerseID.Text) + 1
 
             End If

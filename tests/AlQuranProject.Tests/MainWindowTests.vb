@@ -68,6 +68,11 @@ Public Class MainWindowTests
         Key(form.TextBox1, Keys.Enter)
         AssertVerse(form, 1, 2)
         Assert.Equal("", form.TextBox1.Text)
+        ' A number typed and not yet sent does not take over the verse that Next shows.
+        form.TextBox1.Text = "5"
+        Click(form.Next_)
+        form.TextBox1.Clear()
+        AssertVerse(form, 1, 3)
     End Sub
 
     <Fact>
@@ -103,6 +108,13 @@ Public Class MainWindowTests
         Click(form.Previous)
         AssertVerse(form, 1, 1)
         Assert.Equal(1, form.lstSurah.SelectedIndex)
+        ' An emptied verse box, or the header entry that empties it, is no verse to step from.
+        form.txtVerseID.Text = ""
+        Click(form.Next_)
+        form.cmbSurah.SelectedIndex = 0
+        Click(form.Previous)
+        Assert.Equal("", form.txtVerseID.Text)
+        Assert.Equal(getEAyat(1, 1), form.lblEVerse.Text)
     End Sub
 
     <Fact>
@@ -117,6 +129,11 @@ Public Class MainWindowTests
         Assert.Equal(2, form.lstSurah.SelectedIndex)
         Key(form.lblEVerse, Keys.Up)
         AssertVerse(form, 1, 1)
+        form.txtVerseID.Text = ""
+        Key(form.lblVerse, Keys.Right)
+        Key(form.lblVerse, Keys.Left)
+        Assert.Equal("", form.txtVerseID.Text)
+        Assert.Equal(getEAyat(1, 1), form.lblEVerse.Text)
     End Sub
 
     <Fact>
