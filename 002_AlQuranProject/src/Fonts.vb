@@ -9,7 +9,7 @@ Public Class Fonts
         System.Windows.Forms.Application.Run(frmMain)
     End Sub
 
-    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Fonts_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         onStart()
     End Sub
 
@@ -97,7 +97,7 @@ Public Class Fonts
     End Sub
 
     ''' <summary>
-    ''' Shows the fonts Main's labels hold now, not the saved settings: TextBox1 for lblAVerse,
+    ''' Shows the fonts Quran_Main's labels hold now, not the saved settings: TextBox1 for lblAVerse,
     ''' TextBox2 for lblVerse and TextBox3 for lblEVerse. For an 18 point regular font the parts
     ''' read "Trebuchet MS", " , Bold: False" and so on, up to " , Size: 18".
     ''' </summary>
@@ -144,7 +144,7 @@ Public Class Fonts
     End Sub
 
     ''' <summary>
-    ''' Each choice was applied to Main's labels as soon as it was made, so Apply only has to close
+    ''' Each choice was applied to Quran_Main's labels as soon as it was made, so Apply only has to close
     ''' the dialog and keep them.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -152,7 +152,7 @@ Public Class Fonts
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ' The defaults take effect on Main at once, so Apply is enabled to keep them. Cancel
+        ' The defaults take effect on Quran_Main at once, so Apply is enabled to keep them. Cancel
         ' reverts them like any other change.
         default_Fonts()
         Load_Fonts()
@@ -173,7 +173,7 @@ Public Class Fonts
     End Sub
 
     ''' <summary>
-    ''' Cancel undoes the live edits. The font buttons write straight to Main's labels, so the saved
+    ''' Cancel undoes the live edits. The font buttons write straight to Quran_Main's labels, so the saved
     ''' text, font and colour are copied back from My.Settings. Close does not end this handler, so
     ''' the restore still runs after it.
     ''' </summary>

@@ -8,7 +8,7 @@ Public Class New_Fonts
         frm = New Fonts
         Application.Run(frm)
     End Sub
-    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub New_Fonts_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         call onStart()
     End Sub
     ''' <summary>
@@ -192,7 +192,7 @@ Public Class New_Fonts
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' Close does not end this handler, so the restore below still runs after the form closes.
         Me.Close()
-        ' Reloads the text, font and colour of Main's three verse labels from My.Settings.
+        ' Reloads the text, font and colour of Quran_Main's three verse labels from My.Settings.
         With Quran_Main
             .lblAVerse.Text = My.Settings.lblAVerse
             .lblAVerse.Font = My.Settings.lblAVerse_font

@@ -519,7 +519,7 @@ Partial Public Class Quran_Main
     End Sub
 
 
-    Private Sub Button1_keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
+    Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
         If (e.KeyCode = Keys.Enter) Then
             txtVerseID.Text = TextBox1.Text
             getAyat()
@@ -680,7 +680,7 @@ Partial Public Class Quran_Main
     ''' <summary>
     ''' Enter repeats btnSearch_Click's search, so the two paths must be kept in step.
     ''' </summary>
-    Private Sub Quran_Main_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSearch.KeyDown
+    Private Sub txtSearch_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSearch.KeyDown
         If e.KeyCode = Keys.Enter Then
             Dim matchedList As New List(Of Quran) 'This will hold the matched Quran Search Results
 
