@@ -34,10 +34,10 @@ Public Class Daily_Quran
         Try
             ' An empty or non-numeric verse box makes Convert.ToInt32 throw, so the previous verse
             ' stays shown.
-            lblAVerse.Text = QuranCore.QuranCore.getAAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
-            lblVerse.Text = QuranCore.QuranCore.getAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
+            lblAVerse.Text = QuranCore.QuranCore.getAAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
+            lblVerse.Text = QuranCore.QuranCore.getAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
         Catch e As Exception
-            Debug.WriteLine(e.Message.ToString)
+            Debug.WriteLine(e.Message)
         End Try
     End Sub
     Private Sub cmbSurah_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSurah.SelectedIndexChanged

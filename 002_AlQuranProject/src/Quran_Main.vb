@@ -148,19 +148,19 @@ Partial Public Class Quran_Main
     ''' </summary>
     Private Sub getAyat()
         Try
-            lblAVerse.Text = getAAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
-            lblEVerse.Text = getEAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
-            lblVerse.Text = QuranCore.QuranCore.getAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
+            lblAVerse.Text = getAAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
+            lblEVerse.Text = getEAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
+            lblVerse.Text = QuranCore.QuranCore.getAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
 
 
             ' The second set reads the verse box too: TextBox1 counts only once Go or Enter has
             ' copied it there, so a number typed in it and not yet sent never replaces the verse.
-            lblAVerse.Text = getAAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
-            lblEVerse.Text = getEAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
-            lblVerse.Text = QuranCore.QuranCore.getAyat(Convert.ToInt32(cmbSurah.SelectedIndex), Convert.ToInt32(txtVerseID.Text))
+            lblAVerse.Text = getAAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
+            lblEVerse.Text = getEAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
+            lblVerse.Text = QuranCore.QuranCore.getAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
 
         Catch ex As Exception
-            Debug.WriteLine(ex.Message.ToString)
+            Debug.WriteLine(ex.Message)
         End Try
 
 
@@ -337,7 +337,7 @@ Partial Public Class Quran_Main
             lstSurah.SelectedIndex -= 1
             ' This relies on lblAyat already holding the new chapter's verse count when the index
             ' change returns, so the move lands on that chapter's last verse.
-            txtVerseID.Text = Convert.ToInt32(lblAyat.Text) - 0
+            txtVerseID.Text = Convert.ToInt32(lblAyat.Text)
 
         Else
             txtVerseID.Text = Convert.ToInt32(txtVerseID.Text) - 1
@@ -455,7 +455,7 @@ Partial Public Class Quran_Main
             ' testbox keeps the rewritten query. The grid click highlights with it, so the
             ' highlight matches what was searched rather than what was typed.
             testbox.Text = temp
-            matchedList = globalInfo.searchResults_Q(Convert.ToString(temp))
+            matchedList = globalInfo.searchResults_Q(temp)
             ' Arabic results get a fixed size of 12; the other languages keep the column's current
             ' size.
             dgQuran.Columns(3).DefaultCellStyle.Font = New Font("Muhammadi Bold Font", 12)
@@ -465,12 +465,12 @@ Partial Public Class Quran_Main
         If RadioButton2.Checked = True Then
             
             matchedList = globalInfo.searchResults_U(txtSearch.Text)
-            dgQuran.Columns(3).DefaultCellStyle.Font = New Font(("Alvi Nastaleeq"), dgQuran.Columns(3).DefaultCellStyle.Font.Size)
+            dgQuran.Columns(3).DefaultCellStyle.Font = New Font("Alvi Nastaleeq", dgQuran.Columns(3).DefaultCellStyle.Font.Size)
         End If
         If RadioButton3.Checked = True Then
             
             matchedList = globalInfo.searchResults_E(txtSearch.Text)
-            dgQuran.Columns(3).DefaultCellStyle.Font = New Font(("Arial"), dgQuran.Columns(3).DefaultCellStyle.Font.Size)
+            dgQuran.Columns(3).DefaultCellStyle.Font = New Font("Arial", dgQuran.Columns(3).DefaultCellStyle.Font.Size)
         End If
 
         'Just bind the datagridview to the same object which returned the results above
@@ -650,7 +650,7 @@ Partial Public Class Quran_Main
             If txtVerseID.Text = 1 Then
                 If lstSurah.SelectedIndex = 1 Then Exit Sub
                 lstSurah.SelectedIndex -= 1
-                txtVerseID.Text = Convert.ToInt32(lblAyat.Text) - 0
+                txtVerseID.Text = Convert.ToInt32(lblAyat.Text)
                 lblVerse.Focus()
             Else
                 txtVerseID.Text = Convert.ToInt32(txtVerseID.Text) - 1
@@ -699,20 +699,20 @@ Partial Public Class Quran_Main
                 temp = temp.Replace("ۂ", "ۀ")
 
                 testbox.Text = temp
-                matchedList = globalInfo.searchResults_Q(Convert.ToString(temp))
+                matchedList = globalInfo.searchResults_Q(temp)
                 dgQuran.Columns(3).DefaultCellStyle.Font = New Font("Muhammadi Bold Font", 12)
                 TextBox2.Text = dgQuran.RowCount.ToString()
             End If
             If RadioButton2.Checked = True Then
 
                 matchedList = globalInfo.searchResults_U(txtSearch.Text)
-                dgQuran.Columns(3).DefaultCellStyle.Font = New Font(("Alvi Nastaleeq"), dgQuran.Columns(3).DefaultCellStyle.Font.Size)
+                dgQuran.Columns(3).DefaultCellStyle.Font = New Font("Alvi Nastaleeq", dgQuran.Columns(3).DefaultCellStyle.Font.Size)
                 TextBox2.Text = dgQuran.RowCount.ToString()
             End If
             If RadioButton3.Checked = True Then
 
                 matchedList = globalInfo.searchResults_E(txtSearch.Text)
-                dgQuran.Columns(3).DefaultCellStyle.Font = New Font(("Arial"), dgQuran.Columns(3).DefaultCellStyle.Font.Size)
+                dgQuran.Columns(3).DefaultCellStyle.Font = New Font("Arial", dgQuran.Columns(3).DefaultCellStyle.Font.Size)
             End If
 
             'Just bind the datagridview to the same object which returned the results above
