@@ -3,13 +3,11 @@ Imports System.Data.SQLite
 Public Module QuranCore
 
 #Region "Function"
-    'This function will retrun the complete surahList in a 2D array list
+    'This function will return the complete surahList in a 2D array list
     '[Surah#,SurahName,VerseCount]
-    Private _conStr As String = "Data Source=" + "../../Common Files/Microsoft Shared/QuranCore.pdp" + ";Version=3;" + _
-                           "New=" + "False" + ";"
-    Private _sqlCmd As SQLite.SQLiteCommand
+    Private _conStr As String = "Data Source=../../Common Files/Microsoft Shared/QuranCore.pdp;Version=3;New=False;"
+    Private _sqlCmd As SQLiteCommand
     Private _sqlDr As SQLiteDataReader
-    Private _Flag As Boolean
     ''' <summary>
     ''' Rows 1 to 114 hold one surah each as [Surah#, SurahName, VerseCount].
     ''' </summary>

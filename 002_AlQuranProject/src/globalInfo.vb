@@ -7,7 +7,6 @@ Imports System.Data.SQLite
 Module globalInfo
     Private _sqlCmd As SQLiteCommand
     Private _sqlDr As SQLiteDataReader
-    Private _Flag As Boolean
     ''' <summary>
     ''' The relative path resolves against the process working directory, not the executable's
     ''' folder.
@@ -27,11 +26,11 @@ Module globalInfo
         ' QArVerse.
         _sqlCmd.Parameters.AddWithValue("@srhStr", If(srhStr, String.Empty))
 
-        Dim __sqlCon As SQLiteConnection = New SQLiteConnection(_conStr)
-        _sqlCmd.Connection = __sqlCon
+        Dim sqlConn As SQLiteConnection = New SQLiteConnection(_conStr)
+        _sqlCmd.Connection = sqlConn
         _sqlCmd.Connection.Open()
         _sqlDr = _sqlCmd.ExecuteReader()
-        Dim _qron As List(Of Quran) = New List(Of Quran)()
+        Dim quranList As List(Of Quran) = New List(Of Quran)()
         Dim _quran As Quran = Nothing
         While _sqlDr.Read()
             _quran = New Quran()
@@ -43,12 +42,12 @@ Module globalInfo
             _quran.verseID = Convert.ToString(_sqlDr(2))
             _quran.Verse = Convert.ToString(_sqlDr(3))
 
-            _qron.Add(_quran)
+            quranList.Add(_quran)
         End While
         _sqlDr.Close()
-        __sqlCon.Close()
+        sqlConn.Close()
         _sqlCmd.Connection.Close()
-        Return _qron
+        Return quranList
     End Function
     Public Function searchResults_Q_wo(ByVal srhStr As String) As List(Of Quran)
         _sqlCmd = New SQLiteCommand()
@@ -59,11 +58,11 @@ Module globalInfo
         _sqlCmd.CommandText = qry
         _sqlCmd.Parameters.AddWithValue("@srhStr", If(srhStr, String.Empty))
 
-        Dim __sqlCon As SQLiteConnection = New SQLiteConnection(_conStr)
-        _sqlCmd.Connection = __sqlCon
+        Dim sqlConn As SQLiteConnection = New SQLiteConnection(_conStr)
+        _sqlCmd.Connection = sqlConn
         _sqlCmd.Connection.Open()
         _sqlDr = _sqlCmd.ExecuteReader()
-        Dim _qron As List(Of Quran) = New List(Of Quran)()
+        Dim quranList As List(Of Quran) = New List(Of Quran)()
         Dim _quran As Quran = Nothing
         While _sqlDr.Read()
             _quran = New Quran()
@@ -73,12 +72,12 @@ Module globalInfo
             _quran.verseID = Convert.ToString(_sqlDr(2))
             _quran.Verse = Convert.ToString(_sqlDr(3))
 
-            _qron.Add(_quran)
+            quranList.Add(_quran)
         End While
         _sqlDr.Close()
-        __sqlCon.Close()
+        sqlConn.Close()
         _sqlCmd.Connection.Close()
-        Return _qron
+        Return quranList
     End Function
     Public Function searchResults_U(ByVal srhStr As String) As List(Of Quran)
         _sqlCmd = New SQLiteCommand()
@@ -87,11 +86,11 @@ Module globalInfo
         _sqlCmd.CommandText = qry
         _sqlCmd.Parameters.AddWithValue("@srhStr", If(srhStr, String.Empty))
 
-        Dim __sqlCon As SQLiteConnection = New SQLiteConnection(_conStr)
-        _sqlCmd.Connection = __sqlCon
+        Dim sqlConn As SQLiteConnection = New SQLiteConnection(_conStr)
+        _sqlCmd.Connection = sqlConn
         _sqlCmd.Connection.Open()
         _sqlDr = _sqlCmd.ExecuteReader()
-        Dim _qron As List(Of Quran) = New List(Of Quran)()
+        Dim quranList As List(Of Quran) = New List(Of Quran)()
         Dim _quran As Quran = Nothing
         While _sqlDr.Read()
             _quran = New Quran()
@@ -101,12 +100,12 @@ Module globalInfo
             _quran.verseID = Convert.ToString(_sqlDr(2))
             _quran.Verse = Convert.ToString(_sqlDr(3))
 
-            _qron.Add(_quran)
+            quranList.Add(_quran)
         End While
         _sqlDr.Close()
-        __sqlCon.Close()
+        sqlConn.Close()
         _sqlCmd.Connection.Close()
-        Return _qron
+        Return quranList
     End Function
     Public Function searchResults_E(ByVal srhStr As String) As List(Of Quran)
         _sqlCmd = New SQLiteCommand()
@@ -117,11 +116,11 @@ Module globalInfo
         _sqlCmd.CommandText = qry
         _sqlCmd.Parameters.AddWithValue("@srhStr", If(srhStr, String.Empty))
 
-        Dim __sqlCon As SQLiteConnection = New SQLiteConnection(_conStr)
-        _sqlCmd.Connection = __sqlCon
+        Dim sqlConn As SQLiteConnection = New SQLiteConnection(_conStr)
+        _sqlCmd.Connection = sqlConn
         _sqlCmd.Connection.Open()
         _sqlDr = _sqlCmd.ExecuteReader()
-        Dim _qron As List(Of Quran) = New List(Of Quran)()
+        Dim quranList As List(Of Quran) = New List(Of Quran)()
         Dim _quran As Quran = Nothing
         While _sqlDr.Read()
             _quran = New Quran()
@@ -131,12 +130,12 @@ Module globalInfo
             _quran.verseID = Convert.ToString(_sqlDr(2))
             _quran.Verse = Convert.ToString(_sqlDr(3))
 
-            _qron.Add(_quran)
+            quranList.Add(_quran)
         End While
         _sqlDr.Close()
-        __sqlCon.Close()
+        sqlConn.Close()
         _sqlCmd.Connection.Close()
-        Return _qron
+        Return quranList
     End Function
 
 End Module
