@@ -152,13 +152,6 @@ Partial Public Class Quran_Main
             lblEVerse.Text = getEAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
             lblVerse.Text = QuranCore.QuranCore.getAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
 
-
-            ' The second set reads the verse box too: TextBox1 counts only once Go or Enter has
-            ' copied it there, so a number typed in it and not yet sent never replaces the verse.
-            lblAVerse.Text = getAAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
-            lblEVerse.Text = getEAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
-            lblVerse.Text = QuranCore.QuranCore.getAyat(cmbSurah.SelectedIndex, Convert.ToInt32(txtVerseID.Text))
-
         Catch ex As Exception
             Debug.WriteLine(ex.Message)
         End Try
